@@ -1,0 +1,6 @@
+Module address
+    ''' <summary>
+    ''' A single program-wide value; it is Nothing until something assigns it.
+    ''' </summary>
+    Public WPAQG As String
+End Module
